@@ -341,8 +341,10 @@ Public Class AlternativeSizes
             End With
 
             ' Hide keeps this form instance and its entries, so reopening the dialog shows the
-            ' last bins entered. Only a successful Done reaches this point.
+            ' last bins entered, and the DialogResult ends its ShowDialog. Only a successful Done
+            ' reaches this point.
             aaltsize.Hide()
+            aaltsize.DialogResult = DialogResult.OK
 
         End If
 

@@ -393,6 +393,49 @@ bailout:
     End Sub
 
     ''' <summary>
+    ''' Puts the quantity and unit beside each input box of the datainput form and empties the
+    ''' input boxes the designer left with placeholder text.
+    ''' </summary>
+    Sub edittextdatainput()
+
+        With ddatainput
+            .rch_gammaw.Text = "gammaw (lb/ft3)"
+            .rch_gammas.Text = "gammas (lb/ft3)"
+            .rch_Q.Text = "Q (cfs)"
+            .rch_Vavg.Text = "Vavg (ft/s)"
+            .rch_h.Text = "h (ft)"
+            .rch_W.Text = "W (ft)"
+            .rch_T.Text = "T (degrees F)"
+            .rch_dn.Text = "dn (ft)"
+            .rch_Cs.Text = "Cs (ppm)"
+            .rch_d65.Text = "d65 (mm)"
+            .rch_d35.Text = "d35 (mm)"
+            .rch_ds.Text = "ds (ft)"
+            .rch_sampledate.Text = "sample date"
+            .rch_sampletime.Text = "sample time"
+            .rch_energyslope.Text = "energy slope"
+
+            .txt_gammaw.Text = ""
+            .txt_gammas.Text = ""
+            .txt_Q.Text = ""
+            .txt_Vavg.Text = ""
+            .txt_h.Text = ""
+            .txt_W.Text = ""
+            .txt_T.Text = ""
+            .txt_dn.Text = ""
+            .txt_Cs.Text = ""
+            .txt_d65.Text = ""
+            .txt_d35.Text = ""
+            .txt_ds.Text = ""
+            .txt_sampledate.Text = ""
+            .txt_sampletime.Text = ""
+            .txt_energyslope.Text = ""
+            .txt_totalload.Text = ""
+        End With
+
+    End Sub
+
+    ''' <summary>
     ''' Subroutine moves the datainput form data into the calculation
     ''' variables.
     ''' </summary>

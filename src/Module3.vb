@@ -25,7 +25,7 @@ Module Module3
         ElseIf errorcode1 = 7 Then
             PrintLine(outfilenum, title & "," & sampledate & ", " & "ERRORCODE:" & errorcode1 & "," & "SHEAR STRESS < CRITICAL SHEAR STRESS")
         ElseIf errorcode1 = 8 Then
-            PrintLine(outfilenum, title & "," & sampledate & ", " & "ERRORCODE:" & errorcode1 & "," & "D65 > D35")
+            PrintLine(outfilenum, title & "," & sampledate & ", " & "ERRORCODE:" & errorcode1 & "," & "D65 < D35")
         ElseIf errorcode1 = 199 Then
             PrintLine(outfilenum, title & "," & sampledate & ", " & "ERRORCODE:" & errorcode1 & "," & "UNKNOWN ERROR OCCURED DURING MEP")
         ElseIf errorcode1 = 1112 Then
@@ -183,7 +183,7 @@ Module Module3
 			firstlinearray(8 + i) = CStr(LOWBINBOUND(i)) & " - " & CStr(HIGHBINBOUND(i))
 		Next i
 		firstlinearray(8 + numbins + 1) = "(tons/day)"
-		firstlinearray(8 + numbins + 2) = "(>0.625mm)(tons/day)"
+		firstlinearray(8 + numbins + 2) = "(>0.0625mm)(tons/day)"
 		firstline = Join(firstlinearray, ",")
 		
 		If binschanged = 1 Then 
@@ -270,7 +270,7 @@ Module Module3
 		PrintLine(outfilenum)
 		
         For i = 0 To numbins - 1
-            If IsNumeric(func3(i)) And IsNumeric(func2(i)) And IsNumeric(computedload(i) <> -1) Then
+            If IsNumeric(func3(i)) And IsNumeric(func2(i)) And di(i) <> -1 Then
                 ' A nonempty Zcase1 entry is printed in place of the rounded Zguess value.
                 If Zcase1(i) = "" Then
                     ' Each value goes through CDec before rounding, so it must be convertible to
@@ -280,7 +280,8 @@ Module Module3
                     PrintLine(outfilenum, TAB(5), Decimal.Round(CDec(LOWBINBOUND(i)), 4), TAB(13), Decimal.Round(CDec(HIGHBINBOUND(i)), 4), TAB(25), Decimal.Round(CDec(sus_bin(i)), 2), TAB(35), Decimal.Round(CDec(bed_bin(i)), 2), TAB(45), Decimal.Round(CDec(ibQb(i)), 3), TAB(55), Decimal.Round(CDec(Qsprime(i)), 3), TAB(65), Zcase1(i), TAB(73), Decimal.Round(CDec(Zcalc(i)), 3), TAB(85), Decimal.Round(CDec(func2(i)), 3), TAB(95), Decimal.Round(CDec(func3(i)), 3), TAB(110), Decimal.Round(CDec(computedload(i)), 3))
                 End If
             Else
-                ' A bin that fails the numeric checks prints a line holding only ERRORCODE.
+                ' An unused bin (di = -1) or one that fails the numeric checks prints a line holding
+                ' only ERRORCODE.
                 PrintLine(outfilenum, ERRORCODE)
             End If
 		Next i
