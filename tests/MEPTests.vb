@@ -85,9 +85,7 @@ Public Class MEPTests
 
     <Fact>
     Public Sub SampleDataButtonFillsTheForm()
-        ddatainput.Show()
-        ddatainput.Button3.PerformClick()
-        ddatainput.Hide()
+        FormSample()
         Assert.Equal({"138", "49", "48"}, {ddatainput.txt_Q.Text, ddatainput.txt_bed3.Text, ddatainput.txt_sus1.Text})
     End Sub
 
