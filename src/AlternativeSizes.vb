@@ -58,10 +58,14 @@ Public Class AlternativeSizes
             'error check - are size boundaries in order
             If error_code <> 1 Then
 
-                ' Only consecutive high bounds are compared. An empty previous high counts as
-                ' 0, so the next value always passes. An empty current high skips its test.
-                ' Equal neighbours pass because the test is strict. For example, highs 1, 2,
-                ' "", 4 pass, since 4 is compared with 0.
+                ' The first low is compared with the first high, then consecutive high bounds.
+                ' An empty previous high counts as 0, so the next value always passes. An empty
+                ' current high skips its test. Equal neighbours pass because the test is
+                ' strict. For example, highs 1, 2, "", 4 pass, since 4 is compared with 0.
+                If .txt_size0_high.Text <> "" Then cstb = CSng(.txt_size0_high.Text) Else cstb = 0
+                If .txt_size0_low.Text <> "" Then csgb = CSng(.txt_size0_low.Text) Else csgb = 0
+                If cstb < csgb And .txt_size0_high.Text <> "" Then error_code = 2
+
                 If .txt_size1_high.Text <> "" Then cstb = CSng(.txt_size1_high.Text) Else cstb = 0
                 If .txt_size0_high.Text <> "" Then csgb = CSng(.txt_size0_high.Text) Else csgb = 0
                 ' Checking the current box for text matters because an empty box was read as 0
@@ -126,9 +130,9 @@ Public Class AlternativeSizes
                     .lab_trans1.Text = aaltsize.txt_size0_low.Text & " - " & aaltsize.txt_size0_high.Text
 
                     ' Both bounds go from millimetres to feet before the call: /1000 gives
-                    ' metres, then /0.3047 gives feet. For example, 0.5 mm gives about
-                    ' 0.001641 ft and 2 mm gives about 0.006564 ft.
-                    di(0) = calculations.geometricaverage((CDbl(aaltsize.txt_size0_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size0_high.Text) / 1000) / 0.3047)
+                    ' metres, then /0.3048 gives feet. For example, 0.5 mm gives about
+                    ' 0.001640 ft and 2 mm gives about 0.006562 ft.
+                    di(0) = calculations.geometricaverage((CDbl(aaltsize.txt_size0_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size0_high.Text) / 1000) / 0.3048)
                     ' The stored bounds stay in millimetres as typed, while di holds feet.
                     ' Code that reads both arrays must not mix the units.
                     LOWBINBOUND(0) = CSng(aaltsize.txt_size0_low.Text)
@@ -155,7 +159,7 @@ Public Class AlternativeSizes
                     .lab_sus2.Text = aaltsize.txt_size1_low.Text & " - " & aaltsize.txt_size1_high.Text
                     .lab_trans2.Text = aaltsize.txt_size1_low.Text & " - " & aaltsize.txt_size1_high.Text
 
-                    di(1) = calculations.geometricaverage((CDbl(aaltsize.txt_size1_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size1_high.Text) / 1000) / 0.3047)
+                    di(1) = calculations.geometricaverage((CDbl(aaltsize.txt_size1_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size1_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(1) = CSng(aaltsize.txt_size1_low.Text)
                     HIGHBINBOUND(1) = CSng(aaltsize.txt_size1_high.Text)
 
@@ -176,7 +180,7 @@ Public Class AlternativeSizes
                     .lab_sus3.Text = aaltsize.txt_size2_low.Text & " - " & aaltsize.txt_size2_high.Text
                     .lab_trans3.Text = aaltsize.txt_size2_low.Text & " - " & aaltsize.txt_size2_high.Text
 
-                    di(2) = calculations.geometricaverage((CDbl(aaltsize.txt_size2_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size2_high.Text) / 1000) / 0.3047)
+                    di(2) = calculations.geometricaverage((CDbl(aaltsize.txt_size2_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size2_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(2) = CSng(aaltsize.txt_size2_low.Text)
                     HIGHBINBOUND(2) = CSng(aaltsize.txt_size2_high.Text)
 
@@ -197,7 +201,7 @@ Public Class AlternativeSizes
                     .lab_sus4.Text = aaltsize.txt_size3_low.Text & " - " & aaltsize.txt_size3_high.Text
                     .lab_trans4.Text = aaltsize.txt_size3_low.Text & " - " & aaltsize.txt_size3_high.Text
 
-                    di(3) = calculations.geometricaverage((CDbl(aaltsize.txt_size3_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size3_high.Text) / 1000) / 0.3047)
+                    di(3) = calculations.geometricaverage((CDbl(aaltsize.txt_size3_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size3_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(3) = CSng(aaltsize.txt_size3_low.Text)
                     HIGHBINBOUND(3) = CSng(aaltsize.txt_size3_high.Text)
 
@@ -218,7 +222,7 @@ Public Class AlternativeSizes
                     .lab_sus5.Text = aaltsize.txt_size4_low.Text & " - " & aaltsize.txt_size4_high.Text
                     .lab_trans5.Text = aaltsize.txt_size4_low.Text & " - " & aaltsize.txt_size4_high.Text
 
-                    di(4) = calculations.geometricaverage((CDbl(aaltsize.txt_size4_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size4_high.Text) / 1000) / 0.3047)
+                    di(4) = calculations.geometricaverage((CDbl(aaltsize.txt_size4_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size4_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(4) = CSng(aaltsize.txt_size4_low.Text)
                     HIGHBINBOUND(4) = CSng(aaltsize.txt_size4_high.Text)
 
@@ -239,7 +243,7 @@ Public Class AlternativeSizes
                     .lab_sus6.Text = aaltsize.txt_size5_low.Text & " - " & aaltsize.txt_size5_high.Text
                     .lab_trans6.Text = aaltsize.txt_size5_low.Text & " - " & aaltsize.txt_size5_high.Text
 
-                    di(5) = calculations.geometricaverage((CDbl(aaltsize.txt_size5_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size5_high.Text) / 1000) / 0.3047)
+                    di(5) = calculations.geometricaverage((CDbl(aaltsize.txt_size5_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size5_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(5) = CSng(aaltsize.txt_size5_low.Text)
                     HIGHBINBOUND(5) = CSng(aaltsize.txt_size5_high.Text)
 
@@ -260,7 +264,7 @@ Public Class AlternativeSizes
                     .lab_sus7.Text = aaltsize.txt_size6_low.Text & " - " & aaltsize.txt_size6_high.Text
                     .lab_trans7.Text = aaltsize.txt_size6_low.Text & " - " & aaltsize.txt_size6_high.Text
 
-                    di(6) = calculations.geometricaverage((CDbl(aaltsize.txt_size6_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size6_high.Text) / 1000) / 0.3047)
+                    di(6) = calculations.geometricaverage((CDbl(aaltsize.txt_size6_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size6_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(6) = CSng(aaltsize.txt_size6_low.Text)
                     HIGHBINBOUND(6) = CSng(aaltsize.txt_size6_high.Text)
 
@@ -281,7 +285,7 @@ Public Class AlternativeSizes
                     .lab_sus8.Text = aaltsize.txt_size7_low.Text & " - " & aaltsize.txt_size7_high.Text
                     .lab_trans8.Text = aaltsize.txt_size7_low.Text & " - " & aaltsize.txt_size7_high.Text
 
-                    di(7) = calculations.geometricaverage((CDbl(aaltsize.txt_size7_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size7_high.Text) / 1000) / 0.3047)
+                    di(7) = calculations.geometricaverage((CDbl(aaltsize.txt_size7_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size7_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(7) = CSng(aaltsize.txt_size7_low.Text)
                     HIGHBINBOUND(7) = CSng(aaltsize.txt_size7_high.Text)
 
@@ -302,7 +306,7 @@ Public Class AlternativeSizes
                     .lab_sus9.Text = aaltsize.txt_size8_low.Text & " - " & aaltsize.txt_size8_high.Text
                     .lab_trans9.Text = aaltsize.txt_size8_low.Text & " - " & aaltsize.txt_size8_high.Text
 
-                    di(8) = calculations.geometricaverage((CDbl(aaltsize.txt_size8_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size8_high.Text) / 1000) / 0.3047)
+                    di(8) = calculations.geometricaverage((CDbl(aaltsize.txt_size8_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size8_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(8) = CSng(aaltsize.txt_size8_low.Text)
                     HIGHBINBOUND(8) = CSng(aaltsize.txt_size8_high.Text)
 
@@ -323,7 +327,7 @@ Public Class AlternativeSizes
                     .lab_sus10.Text = aaltsize.txt_size9_low.Text & " - " & aaltsize.txt_size9_high.Text
                     .lab_trans10.Text = aaltsize.txt_size9_low.Text & " - " & aaltsize.txt_size9_high.Text
 
-                    di(9) = calculations.geometricaverage((CDbl(aaltsize.txt_size9_low.Text) / 1000) / 0.3047, (CDbl(aaltsize.txt_size9_high.Text) / 1000) / 0.3047)
+                    di(9) = calculations.geometricaverage((CDbl(aaltsize.txt_size9_low.Text) / 1000) / 0.3048, (CDbl(aaltsize.txt_size9_high.Text) / 1000) / 0.3048)
                     LOWBINBOUND(9) = CSng(aaltsize.txt_size9_low.Text)
                     HIGHBINBOUND(9) = CSng(aaltsize.txt_size9_high.Text)
 

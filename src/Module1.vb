@@ -218,7 +218,7 @@ Module Module1
                 outfile(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, outputfile, title, sampledate, sampletime, energyslope, readerror, errorreturn)
                 outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, counter)
 
-                FileClose(outputfile) : FileClose(summaryfile)
+                FileClose(outputfile) : FileClose(summaryfile) : FileClose(errorfile)
             End If
 
             'hide the button in ddatainput that continues with alternative sizes
@@ -272,7 +272,7 @@ Module Module1
 
             'get file data........loop for every line that can be read
             While EOF(inputfile) = False And file12 = 0
-' Target of the GoTo in bailout. Execution re-enters here without re-testing the While condition,
+' Target of the Resume in bailout. Execution re-enters here without re-testing the While condition,
 ' so the record after the failing one is read next.
 ReadData:
                 'clear variables
@@ -333,6 +333,7 @@ ReadData:
             'close files
             FileClose(outputfile)
             FileClose(inputfile)
+            FileClose(summaryfile) : FileClose(errorfile)
         End If
 
         ' The reported total adds three separate counts: runtime errors caught by bailout, read
@@ -357,7 +358,7 @@ bailout:
             outerrorsummary(1111, errorfile, sampledate, title)
             ' Resumes with the next record. Output and error files stay open, so later samples
             ' keep appending to the same files.
-            GoTo ReadData
+            Resume ReadData
         Else
             MsgBox("Unknown Fatal Error ... Exiting") ' Message if data input error from sys to exit
             End
@@ -521,9 +522,9 @@ bailout:
     ''' <remarks>Generalize to not include the hard coded 16 value</remarks>
     Private Sub initializebinvars()
         Dim i As Long
-        ' Bins 1 to 15 get ERRORCODE so a value never computed shows up as -9999. computedload is
+        ' Bins 0 to 15 get ERRORCODE so a value never computed shows up as -9999. computedload is
         ' set to 0 instead, so an uncomputed bin reports no load.
-        For i = 1 To 15
+        For i = 0 To 15
             chi(i) = ERRORCODE
             chi2(i) = ERRORCODE
             phistar(i) = ERRORCODE

@@ -343,9 +343,9 @@ Module Module3
                     LOWBINBOUND(j) = CSng(linearray(i))
                     HIGHBINBOUND(j) = CSng(linearray(i + 1))
                     di(j) = geometricaverage(LOWBINBOUND(j), HIGHBINBOUND(j))
-                    ' The mean in millimetres is divided by 1000 and then by 0.3047, so a 1 mm
-                    ' mean gives about 0.003282.
-                    di(j) = di(j) / 1000# / 0.3047
+                    ' The mean in millimetres is divided by 1000 and then by 0.3048, so a 1 mm
+                    ' mean gives about 0.003281.
+                    di(j) = di(j) / 1000# / 0.3048
                     j = j + 1
                 Next i
 

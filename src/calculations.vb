@@ -65,7 +65,7 @@ Module calculations
 					' Finds the bin where the running percent crosses 35 and interpolates between
 					' its size and the next, e.g. 30% then +10%, sizes 0.002 and 0.001 give 0.002
 					' - 0.0001*5 = 0.0015.
-					If temp < 35 And (temp + bed_bin(i + 1)) > 35 Then
+					If temp <= 35 And (temp + bed_bin(i + 1)) > 35 Then
 						upperpercent = temp
 						lowerpercent = temp + bed_bin(i + 1)
 						erftop = di(i)
@@ -87,7 +87,7 @@ Module calculations
 			For i = 0 To numbins - 1
 				If bed_bin(i) > 0 Then
 					temp = temp + bed_bin(i)
-					If temp < 65 And (temp + bed_bin(i + 1)) > 65 Then
+					If temp <= 65 And (temp + bed_bin(i + 1)) > 65 Then
 						upperpercent = temp
 						lowerpercent = temp + bed_bin(i + 1)
 						erftop = di(i)
@@ -99,11 +99,11 @@ Module calculations
 			
 			d65ft = erftop + (((erfbottom - erftop) / (lowerpercent - upperpercent)) * (65 - upperpercent))
 			
+		Else
+			' Converts mm to ft, e.g. 0.5 mm / 1000 / 0.3048 = 0.001640 ft.
+			d65ft = d65 / 1000 / 0.3048
+			d35ft = d35 / 1000 / 0.3048
 		End If
-		
-		' Converts mm to ft, e.g. 0.5 mm / 1000 / 0.3047 = 0.001641 ft.
-		d65ft = d65 / 1000 / 0.3047
-		d35ft = d35 / 1000 / 0.3047
 		
 		If d65ft < d35ft Then 'checks for blank or out of range d65
 			calculateMEP = 8
@@ -119,7 +119,7 @@ Module calculations
 		For i = 0 To numbins - 1
 			If bed_bin(i) > 0 Then
 				temp = temp + bed_bin(i)
-				If temp < 35 And (temp + bed_bin(i + 1)) > 35 Then
+				If temp <= 35 And (temp + bed_bin(i + 1)) > 35 Then
 					upperpercent = temp
 					lowerpercent = temp + bed_bin(i + 1)
 					erftop = di(i)
@@ -140,7 +140,7 @@ Module calculations
 		For i = 0 To numbins - 1
 			If bed_bin(i) > 0 Then
 				temp = temp + bed_bin(i)
-				If temp < 65 And (temp + bed_bin(i + 1)) > 65 Then
+				If temp <= 65 And (temp + bed_bin(i + 1)) > 65 Then
 					upperpercent = temp
 					lowerpercent = temp + bed_bin(i + 1)
 					erftop = di(i)
@@ -254,7 +254,7 @@ Module calculations
 			
 			' Needs suspended load, a bed result and a size at or above this limit; other bins get
 			' ERRORCODE.
-			If sus_bin(i) > 0 And Not ibQb(i) = ERRORCODE And di(i) >= 0.0002034788316376764 Then
+			If sus_bin(i) > 0 And Not ibQb(i) = ERRORCODE And di(i) >= 0.00020341207349081365 Then
 				Qsprime_ib(i) = Qsprime(i) / ibQb(i)
 				Zinc = 0.0001
 				Zhi = 0
@@ -300,7 +300,7 @@ Module calculations
 						End If
 					Loop 
 					
-					If di(i) >= 0.0002034788316376764 Then
+					If di(i) >= 0.00020341207349081365 Then
 						
 						If sus_bin(i) >= binpercenttolerance And bed_bin(i) >= binpercenttolerance Then
 							' The arrays keep one unused last slot, so after k points UBound is k
@@ -437,7 +437,7 @@ Module calculations
 				' sumtotal and sandsumtotal are added to but never reset here.
 				sumtotal = sumtotal + computedload(i)
 				
-				If di(i) >= 0.00020511978995733506 Then
+				If di(i) >= 0.0002050524934383202 Then
 					sandsumtotal = sandsumtotal + computedload(i)
 				End If
 				

@@ -96,10 +96,10 @@ Public Class MEPTests
             Assert.DoesNotMatch("^(Rich)?TextBox\d", c.Text)
         Next
         Assert.Equal(0, Run(FormSample()))
-        Assert.InRange(sumtotal, 116.95, 117.05)
+        Assert.InRange(sumtotal, 117.0, 117.1)
         Dim text = File.ReadAllText(report)
         Assert.Contains("Test River", text)
-        Assert.Matches("TOTAL +117\.00", text)
+        Assert.Matches("TOTAL +117\.04", text)
         Assert.Contains("Test River," & CStr(#1/2/2000#) & ",138,100,", File.ReadAllText(summary))
         Assert.Contains("," & CStr(computedload(2)) & "," & CStr(computedload(3)) & ",", File.ReadAllText(summary))
     End Sub
@@ -123,7 +123,7 @@ Public Class MEPTests
         Assert.False(aaltsize.Visible)
         Assert.True(ddatainput.Enabled)
         Assert.Equal({"0.5 - 2", ""}, {ddatainput.lab_bed5.Text, ddatainput.lab_trans6.Text})
-        Assert.Equal(Math.Sqrt(0.5 * 2) / 1000 / 0.3047, di(4), 6)
+        Assert.Equal(Math.Sqrt(0.5 * 2) / 1000 / 0.3048, di(4), 6)
         Assert.Equal(New Double() {0.5, 2, -1}, {LOWBINBOUND(4), HIGHBINBOUND(4), di(5)})
 
         Dim s = FormSample()
@@ -136,29 +136,49 @@ Public Class MEPTests
         Assert.Contains("Test River,", File.ReadAllText(summary))
     End Sub
 
+    ''' <summary>Runs main as a user does in file mode, answering each dialog as it opens.</summary>
+    Private Shared Sub RunFileMode(input As String, output As String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Visible)
+                                   Dim ok = f?.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+                                   If f Is Fform1 Then
+                                       Fform1.opt_infile.Checked = True
+                                       Fform1.Button1.PerformClick()
+                                   ElseIf ok IsNot Nothing Then
+                                       f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = If(ok.Text = "Open", input, output)
+                                       ok.PerformClick()
+                                   ElseIf f?.GetType().Name = "MessageBoxForm" Then
+                                       f.Close()
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            main()
+        Finally
+            timer.Stop()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FileModeReadsTheSamplesAndWritesResultsAndErrors()
-        Dim record = ",1/2/2000,1200,0.001,32.17,62.4,165,138,1.62,1.2,73,{0},0.3,100,0.273,0.182,1.2,48,11,38,3,0,1,11,49,26,13"
-        Dim csv = Path.GetTempFileName()
-        File.WriteAllLines(csv, {"river samples", "***", "5,0.002,0.0625,0.0625,0.125,0.125,0.25,0.25,0.5,0.5,2", "###,Good" & String.Format(record, 75.2), "###,Cold" & String.Format(record, 20)})
-        Open(10, csv, OpenMode.Input) : Open(1, report, OpenMode.Output) : Open(5, summary, OpenMode.Output) : Open(7, errors, OpenMode.Output)
-        Dim s As New Sample
-        Assert.Equal(0, s.ReadFile(10))
-        Assert.Equal({5, 1}, {numbins, s.binschanged})
-        Assert.Equal(New Single() {0.5, 2, 73, 13}, {LOWBINBOUND(4), HIGHBINBOUND(4), s.W, s.bed(4)})
-        Assert.Equal(Math.Sqrt(0.5 * 2) / 1000 / 0.3047, di(4), 6)
-        Dim code = s.Calculate(1)
-        Assert.Equal(0, code)
-        s.Write(1, 5, code)
-        Assert.Equal(0, s.ReadFile(10))
-        code = s.Calculate(1)
-        outerrorfile(code, 1, s.sampledate, s.title)
-        outerrorsummary(code, 7, s.sampledate, s.title)
-        FileClose()
-        Dim failed = "Cold," & CStr(#1/2/2000#) & ", ERRORCODE:3,TEMPERATURE NOT BETWEEN 32 and 80 DEGREES F"
-        Assert.Matches("(?s)Good.*TOTAL.*" & failed, File.ReadAllText(report))
-        Assert.Matches("(?s)0.5 - 2,,\(tons/day\),\(>0.0625mm\)\(tons/day\).*Good," & CStr(#1/2/2000#) & ",138,", File.ReadAllText(summary))
-        Assert.Equal({failed}, File.ReadAllLines(errors))
+        ' {0} is the depth h, {1} the temperature, {2} the suspended percentages past the fifth bin and {3} the bed ones from the fifth.
+        Dim record = ",1/2/2000,1200,0.001,32.17,62.4,165,138,1.62,{0},73,{1},0.3,100,0.273,0.182,1.2,48,11,38,3,0,{2}1,11,49,26,{3}"
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        File.WriteAllLines(Path.Combine(dir, "in.csv"), {"river samples", "***", "5,0.002,0.0625,0.0625,0.125,0.125,0.25,0.25,0.5,0.5,2",
+                           "###,Good" & String.Format(record, 1.2, 75.2, "", 13), "###,Cold" & String.Format(record, 1.2, 20, "", 13),
+                           "***", "10,0.001,0.0625,0.0625,0.125,0.125,0.25,0.25,0.5,0.5,1,1,2,2,4,4,8,8,16,16,32",
+                           "###,Shallow one" & String.Format(record, 0.05, 75.2, "0,0,0,0,0,", "8,2,0,1,2,0"), "###,Shallow two" & String.Format(record, 0.05, 75.2, "0,0,0,0,0,", "8,2,0,1,2,0")})
+        Dim output = Path.Combine(dir, "out.txt")
+        RunFileMode(Path.Combine(dir, "in.csv"), output)
+        Assert.Equal(New Single() {10, 16, 32}, {numbins, LOWBINBOUND(9), HIGHBINBOUND(9)})
+        Assert.Equal(Math.Sqrt(16 * 32) / 1000 / 0.3048, di(9), 6)
+        Dim failed = {"Cold," & CStr(#1/2/2000#) & ", ERRORCODE:3,TEMPERATURE NOT BETWEEN 32 and 80 DEGREES F",
+                      "Shallow one," & CStr(#1/2/2000#) & ", ERRORCODE:1111,CALCULATED TOTAL LOAD UNREALISTIC",
+                      "Shallow two," & CStr(#1/2/2000#) & ", ERRORCODE:1111,CALCULATED TOTAL LOAD UNREALISTIC"}
+        Assert.Matches("(?s)Good.*TOTAL.*" & failed(0) & ".*Shallow one,.*ERRORCODE:1111.*Shallow two,.*ERRORCODE:1111", File.ReadAllText(output))
+        Assert.Matches("(?s)0.5 - 2,,\(tons/day\),\(>0.0625mm\)\(tons/day\).*Good," & CStr(#1/2/2000#) & ",138,", File.ReadAllText(output & ".sum"))
+        Assert.Equal(failed, File.ReadAllLines(output & ".err"))
     End Sub
 
     <Fact>
@@ -172,6 +192,7 @@ Public Class MEPTests
         Assert.Equal(3, code(Sub(s) s.T = 80.1, 1))
         Assert.Equal(0, code(Sub(s) s.T = 80, 1))
         Assert.Equal(8, code(Sub(s) s.d65 = 0.1, 1))
+        Assert.Equal(0, code(Sub(s) s.d65 = -9999, 1))
         Assert.Equal(6, code(Sub(s) s.d35 = 0.05, 1))
         Assert.Equal(4, code(Sub(s) s.Q = 50, 1))
         Assert.Equal(1, code(Sub(s) s.Q = 138, 50))
