@@ -245,7 +245,7 @@ Module calculations
 		
 		For i = 0 To numbins - 1
 			
-			F(i) = ((0.6666666666666666 + ((36# * viscosity ^ 2) / (gravity * di(i) ^ 3 * (gammas / gammaw - 1)))) ^ 0.5) - (((36# * viscosity ^ 2) / (gravity * di(i) ^ 3 * (gammas / gammaw - 1))) ^ 0.5)
+			F(i) = ((2 / 3 + ((36# * viscosity ^ 2) / (gravity * di(i) ^ 3 * (gammas / gammaw - 1)))) ^ 0.5) - (((36# * viscosity ^ 2) / (gravity * di(i) ^ 3 * (gammas / gammaw - 1))) ^ 0.5)
 			Vs(i) = F(i) * (di(i) * gravity * ((gammas - gammaw) / gammaw)) ^ 0.5
 			
 			Adblprime(i) = 2 * di(i) / h
@@ -254,7 +254,7 @@ Module calculations
 			
 			' Needs suspended load, a bed result and a size at or above this limit; other bins get
 			' ERRORCODE.
-			If sus_bin(i) > 0 And Not ibQb(i) = ERRORCODE And di(i) >= 0.00020341207349081365 Then
+			If sus_bin(i) > 0 And Not ibQb(i) = ERRORCODE And di(i) >= 0.062 / 1000 / 0.3048 Then
 				Qsprime_ib(i) = Qsprime(i) / ibQb(i)
 				Zinc = 0.0001
 				Zhi = 0
@@ -300,7 +300,7 @@ Module calculations
 						End If
 					Loop 
 					
-					If di(i) >= 0.00020341207349081365 Then
+					If di(i) >= 0.062 / 1000 / 0.3048 Then
 						
 						If sus_bin(i) >= binpercenttolerance And bed_bin(i) >= binpercenttolerance Then
 							' The arrays keep one unused last slot, so after k points UBound is k
@@ -437,7 +437,7 @@ Module calculations
 				' sumtotal and sandsumtotal are added to but never reset here.
 				sumtotal = sumtotal + computedload(i)
 				
-				If di(i) >= 0.0002050524934383202 Then
+				If di(i) >= 0.0625 / 1000 / 0.3048 Then
 					sandsumtotal = sandsumtotal + computedload(i)
 				End If
 				
