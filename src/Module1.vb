@@ -95,8 +95,8 @@ Module Module1
         Dim errortotal As Single
         Dim fine, onetime As Single
         Dim outputfile, errorfile, summaryfile, inputfile As Long
-        Dim file17 As System.Windows.Forms.DialogResult
-        Dim openfilename As System.Windows.Forms.DialogResult
+        Dim saveresult As System.Windows.Forms.DialogResult
+        Dim openresult As System.Windows.Forms.DialogResult
 
         ' Any runtime error in this routine or in routines it calls without their own handler
         ' lands at bailout. In file mode that counts one unknown error and restarts the loop at
@@ -205,8 +205,8 @@ Module Module1
             ' FileOpen in Output mode truncates, so an existing file of the chosen name is
             ' replaced without asking.
             saveFileDialog1.OverwritePrompt = False ' do not prompt before overwriting an existing file
-            file17 = saveFileDialog1.ShowDialog()
-            If file17 = DialogResult.Cancel Then
+            saveresult = saveFileDialog1.ShowDialog()
+            If saveresult = DialogResult.Cancel Then
                 MsgBox("User selected Cancel... no output file saved")
             Else
                 ' The summary and error files take their names from the chosen one. For example,
@@ -233,16 +233,16 @@ Module Module1
 
             sstatusform.pnl1.Text = "GET FILE NAME TO OPEN" 'message to the user
             sstatusform.pnl2.Text = System.DateTime.Now.ToString
-            'set beginning value of end of file marker (file12 eof(10))
-            Dim file12 As Long = 0
+            'set beginning value of end of file marker
+            Dim eofmarker As Long = 0
             With openfiledialog1
                 .Filter = "All files | *.*| csv files | *.csv"
                 .FilterIndex = 2
             End With
 
             'get the name of the file to use as input
-            openfilename = openfiledialog1.ShowDialog()
-            If openfilename = DialogResult.Cancel Then
+            openresult = openfiledialog1.ShowDialog()
+            If openresult = DialogResult.Cancel Then
                 MsgBox("User selected Cancel... no input file selected")
                 End
             End If
@@ -260,8 +260,8 @@ Module Module1
             End With
 
             saveFileDialog1.OverwritePrompt = False ' do not prompt before overwriting an existing file
-            file17 = saveFileDialog1.ShowDialog()
-            If file17 <> DialogResult.Cancel Then
+            saveresult = saveFileDialog1.ShowDialog()
+            If saveresult <> DialogResult.Cancel Then
                 FileOpen(outputfile, saveFileDialog1.FileName, OpenMode.Output)
                 FileOpen(summaryfile, saveFileDialog1.FileName & ".sum", OpenMode.Output)
                 FileOpen(errorfile, saveFileDialog1.FileName & ".err", OpenMode.Output)
@@ -271,7 +271,7 @@ Module Module1
             End If
 
             'get file data........loop for every line that can be read
-            While EOF(inputfile) = False And file12 = 0
+            While EOF(inputfile) = False And eofmarker = 0
 ' Target of the Resume in bailout. Execution re-enters here without re-testing the While condition,
 ' so the record after the failing one is read next.
 ReadData:
