@@ -92,8 +92,8 @@ Module Module1
         Dim sampletime As Long
         Dim sampledate As Date
         Dim energyslope As Single
-        Dim errortotal As Single
-        Dim fine, onetime As Single
+        Dim calcerrors As Single
+        Dim inputerrors, onetime As Single
         Dim outputfile, errorfile, summaryfile, inputfile As Long
         Dim saveresult As System.Windows.Forms.DialogResult
         Dim openresult As System.Windows.Forms.DialogResult
@@ -108,8 +108,8 @@ Module Module1
         Dim openfiledialog1 As New System.Windows.Forms.OpenFileDialog
         Dim openfiledialog2 As New System.Windows.Forms.OpenFileDialog
         Dim minpercent As Double = 1
-        fine = 0
-        errortotal = 0
+        inputerrors = 0
+        calcerrors = 0
         Dim unknownerrors As Single = 0
         errorswritten = 0
 
@@ -310,9 +310,9 @@ ReadData:
                         counter = 0
 
                     ElseIf errorreturn <> 0 Then 'if error was returned from trying to do the MEP calcs
-                        ' Calculation failures go here. Read failures go to fine instead, so the
-                        ' two are tallied apart.
-                        errortotal = errortotal + 1
+                        ' Calculation failures go here. Read failures go to inputerrors instead, so
+                        ' the two are tallied apart.
+                        calcerrors = calcerrors + 1
                         ' The same code is written both to the main output file and to the .err
                         ' file. Each failed sample therefore appears in both places.
                         outerrorfile(errorreturn, outputfile, sampledate, title)
@@ -320,7 +320,7 @@ ReadData:
                     End If
 
                 ElseIf readerror <> 99 Then
-                    fine = fine + 1
+                    inputerrors = inputerrors + 1
                     outerrorfile(readerror, outputfile, sampledate, title)
                     outerrorsummary(readerror, errorfile, sampledate, title)
                 End If
@@ -338,7 +338,7 @@ ReadData:
 
         ' The reported total adds three separate counts: runtime errors caught by bailout, read
         ' errors other than 99, and calculation errors. A sample counts in only one of them.
-        errorswritten = unknownerrors + fine + errortotal
+        errorswritten = unknownerrors + inputerrors + calcerrors
 
         MsgBox("Program Complete with a total of " & errorswritten & " errors")
         Exit Sub
