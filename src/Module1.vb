@@ -302,8 +302,6 @@ ReadData:
                     errorreturn = calculations.calculateMEP(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, minpercent)
 
                     If errorreturn = 0 Then 'if MEP calcs run without error then do this
-                        If onetime = 1 Then
-                        End If
                         outfile(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, outputfile, title, sampledate, sampletime, energyslope, readerror, errorreturn)
                         outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, counter)
                         'then counting errors reset
