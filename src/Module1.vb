@@ -87,7 +87,7 @@ Module Module1
         Dim errorswritten As Single
 
         Dim errorreturn, readerror As Single
-        Dim counter As Integer
+        Dim binschanged As Integer
         Dim title As String
         Dim sampletime As Long
         Dim sampledate As Date
@@ -115,7 +115,7 @@ Module Module1
 
         Fform1.AutoScale = True 'set the autoscale parameter on the mainform so alternative screen resolutions are accommodated
 
-        counter = 1
+        binschanged = 1
         onetime = 1
         outputfile = 1
         summaryfile = 5
@@ -216,7 +216,7 @@ Module Module1
                 FileOpen(errorfile, saveFileDialog1.FileName & ".err", OpenMode.Output)
 
                 outfile(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, outputfile, title, sampledate, sampletime, energyslope, readerror, errorreturn)
-                outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, counter)
+                outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, binschanged)
 
                 FileClose(outputfile) : FileClose(summaryfile) : FileClose(errorfile)
             End If
@@ -289,7 +289,7 @@ ReadData:
                 sstatusform.pnl2.Text = System.DateTime.Now.ToString
                 ' Zero means the record was read without error. Only then is calculateMEP run.
                 readerror = getfiledata(inputfile, Q, Vavg, h, W, T, dn, Cs, _
-                                          d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, title, sampletime, sampledate, energyslope, counter)
+                                          d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, title, sampletime, sampledate, energyslope, binschanged)
 
                 ' Check if filegetdata didn't find an input error
                 If readerror = 0 Then
@@ -303,9 +303,9 @@ ReadData:
 
                     If errorreturn = 0 Then 'if MEP calcs run without error then do this
                         outfile(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, outputfile, title, sampledate, sampletime, energyslope, readerror, errorreturn)
-                        outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, counter)
-                        'then counting errors reset
-                        counter = 0
+                        outsummary(Q, Vavg, h, W, T, dn, Cs, d65, d35, ds, sus_concen, bed_size, gravity, gammas, gammaw, summaryfile, title, sampledate, sampletime, energyslope, readerror, errorreturn, binschanged)
+                        'the summary headers are written again only when getfiledata reads new bins
+                        binschanged = 0
 
                     ElseIf errorreturn <> 0 Then 'if error was returned from trying to do the MEP calcs
                         ' Calculation failures go here. Read failures go to inputerrors instead, so
