@@ -32,8 +32,8 @@ Public Class AlternativeSizes
         ' runs first because the order check calls CSng, which would throw on text that is not
         ' a number.
         Dim error_code As Long
-        Dim cstb As Single 'current lower size boundary
-        Dim csgb As Single 'current higher size boundary
+        Dim upperbound As Single 'current higher size boundary
+        Dim lowerbound As Single 'current lower size boundary
 
         error_code = 0
 
@@ -62,47 +62,47 @@ Public Class AlternativeSizes
                 ' An empty previous high counts as 0, so the next value always passes. An empty
                 ' current high skips its test. Equal neighbours pass because the test is
                 ' strict. For example, highs 1, 2, "", 4 pass, since 4 is compared with 0.
-                If .txt_size0_high.Text <> "" Then cstb = CSng(.txt_size0_high.Text) Else cstb = 0
-                If .txt_size0_low.Text <> "" Then csgb = CSng(.txt_size0_low.Text) Else csgb = 0
-                If cstb < csgb And .txt_size0_high.Text <> "" Then error_code = 2
+                If .txt_size0_high.Text <> "" Then upperbound = CSng(.txt_size0_high.Text) Else upperbound = 0
+                If .txt_size0_low.Text <> "" Then lowerbound = CSng(.txt_size0_low.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size0_high.Text <> "" Then error_code = 2
 
-                If .txt_size1_high.Text <> "" Then cstb = CSng(.txt_size1_high.Text) Else cstb = 0
-                If .txt_size0_high.Text <> "" Then csgb = CSng(.txt_size0_high.Text) Else csgb = 0
+                If .txt_size1_high.Text <> "" Then upperbound = CSng(.txt_size1_high.Text) Else upperbound = 0
+                If .txt_size0_high.Text <> "" Then lowerbound = CSng(.txt_size0_high.Text) Else lowerbound = 0
                 ' Checking the current box for text matters because an empty box was read as 0
                 ' just above, and 0 would otherwise always fail as out of order.
-                If cstb < csgb And .txt_size1_high.Text <> "" Then error_code = 2
+                If upperbound < lowerbound And .txt_size1_high.Text <> "" Then error_code = 2
 
-                If .txt_size2_high.Text <> "" Then cstb = CSng(.txt_size2_high.Text) Else cstb = 0
-                If .txt_size1_high.Text <> "" Then csgb = CSng(.txt_size1_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size2_high.Text <> "" Then error_code = 2
+                If .txt_size2_high.Text <> "" Then upperbound = CSng(.txt_size2_high.Text) Else upperbound = 0
+                If .txt_size1_high.Text <> "" Then lowerbound = CSng(.txt_size1_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size2_high.Text <> "" Then error_code = 2
 
-                If .txt_size3_high.Text <> "" Then cstb = CSng(.txt_size3_high.Text) Else cstb = 0
-                If .txt_size2_high.Text <> "" Then csgb = CSng(.txt_size2_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size3_high.Text <> "" Then error_code = 2
+                If .txt_size3_high.Text <> "" Then upperbound = CSng(.txt_size3_high.Text) Else upperbound = 0
+                If .txt_size2_high.Text <> "" Then lowerbound = CSng(.txt_size2_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size3_high.Text <> "" Then error_code = 2
 
-                If .txt_size4_high.Text <> "" Then cstb = CSng(.txt_size4_high.Text) Else cstb = 0
-                If .txt_size3_high.Text <> "" Then csgb = CSng(.txt_size3_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size4_high.Text <> "" Then error_code = 2
+                If .txt_size4_high.Text <> "" Then upperbound = CSng(.txt_size4_high.Text) Else upperbound = 0
+                If .txt_size3_high.Text <> "" Then lowerbound = CSng(.txt_size3_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size4_high.Text <> "" Then error_code = 2
 
-                If .txt_size5_high.Text <> "" Then cstb = CSng(.txt_size5_high.Text) Else cstb = 0
-                If .txt_size4_high.Text <> "" Then csgb = CSng(.txt_size4_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size5_high.Text <> "" Then error_code = 2
+                If .txt_size5_high.Text <> "" Then upperbound = CSng(.txt_size5_high.Text) Else upperbound = 0
+                If .txt_size4_high.Text <> "" Then lowerbound = CSng(.txt_size4_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size5_high.Text <> "" Then error_code = 2
 
-                If .txt_size6_high.Text <> "" Then cstb = CSng(.txt_size6_high.Text) Else cstb = 0
-                If .txt_size5_high.Text <> "" Then csgb = CSng(.txt_size5_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size6_high.Text <> "" Then error_code = 2
+                If .txt_size6_high.Text <> "" Then upperbound = CSng(.txt_size6_high.Text) Else upperbound = 0
+                If .txt_size5_high.Text <> "" Then lowerbound = CSng(.txt_size5_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size6_high.Text <> "" Then error_code = 2
 
-                If .txt_size7_high.Text <> "" Then cstb = CSng(.txt_size7_high.Text) Else cstb = 0
-                If .txt_size6_high.Text <> "" Then csgb = CSng(.txt_size6_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size7_high.Text <> "" Then error_code = 2
+                If .txt_size7_high.Text <> "" Then upperbound = CSng(.txt_size7_high.Text) Else upperbound = 0
+                If .txt_size6_high.Text <> "" Then lowerbound = CSng(.txt_size6_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size7_high.Text <> "" Then error_code = 2
 
-                If .txt_size8_high.Text <> "" Then cstb = CSng(.txt_size8_high.Text) Else cstb = 0
-                If .txt_size7_high.Text <> "" Then csgb = CSng(.txt_size7_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size8_high.Text <> "" Then error_code = 2
+                If .txt_size8_high.Text <> "" Then upperbound = CSng(.txt_size8_high.Text) Else upperbound = 0
+                If .txt_size7_high.Text <> "" Then lowerbound = CSng(.txt_size7_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size8_high.Text <> "" Then error_code = 2
 
-                If .txt_size9_high.Text <> "" Then cstb = CSng(.txt_size9_high.Text) Else cstb = 0
-                If .txt_size8_high.Text <> "" Then csgb = CSng(.txt_size8_high.Text) Else csgb = 0
-                If cstb < csgb And .txt_size9_high.Text <> "" Then error_code = 2
+                If .txt_size9_high.Text <> "" Then upperbound = CSng(.txt_size9_high.Text) Else upperbound = 0
+                If .txt_size8_high.Text <> "" Then lowerbound = CSng(.txt_size8_high.Text) Else lowerbound = 0
+                If upperbound < lowerbound And .txt_size9_high.Text <> "" Then error_code = 2
             End If
 
         End With
